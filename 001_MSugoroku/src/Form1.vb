@@ -1,0 +1,25 @@
+Option Strict Off
+Option Explicit On
+
+Partial Friend Class Form1
+    Inherits System.Windows.Forms.Form
+    Private Sub btnSaikoro_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnSaikoro.Click
+        ' While Jidou is set and NowJunban is 2, clicks leave SaikoroMove unchanged.
+        If Jidou And NowJunban = 2 Then
+            Exit Sub
+        End If
+        SaikoroMove = False
+    End Sub
+    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Call ShowMap(0, 0)
+    End Sub
+    Private Sub Form1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Dim Cancel As Boolean = eventArgs.Cancel
+        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
+        ' End quits the whole program at once on any close except Windows shutdown.
+        If UnloadMode <> System.Windows.Forms.CloseReason.WindowsShutDown Then
+            End
+        End If
+        eventArgs.Cancel = Cancel
+    End Sub
+End Class
