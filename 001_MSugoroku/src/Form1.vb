@@ -4,8 +4,8 @@ Option Explicit On
 Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
     Private Sub btnSaikoro_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles btnSaikoro.Click
-        ' While Jidou is set and NowJunban is 2, clicks leave SaikoroMove unchanged.
-        If Jidou And NowJunban = 2 Then
+        ' On the computer's turn (Jidou set and NowJunban 1), clicks leave SaikoroMove unchanged.
+        If Jidou And NowJunban = 1 Then
             Exit Sub
         End If
         SaikoroMove = False

@@ -14,7 +14,6 @@ Module MechamonSugoroku
     Public SaikoroMove As Boolean
     Public Jidou As Boolean
     Dim Gaming As Boolean
-    Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
     Sub GameInit()
         NowLocate(0) = 0
@@ -284,7 +283,7 @@ Module MechamonSugoroku
     Sub Wait(ByRef T As Short)
         Dim i As Short
         For i = 1 To T
-            Sleep(100)
+            System.Threading.Thread.Sleep(100)
             Application.DoEvents()
         Next
     End Sub
