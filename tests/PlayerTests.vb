@@ -140,6 +140,12 @@ Public Class PlayerTests
                 Assert.Equal(Path(0)(Path(0).Count - 2) + 3, Path(0).Last())
                 Assert.Equal(Path(1)(Path(1).Count - 2) - 2, Path(1).Last())
             End Sub)
+        ' A jump back past the start stops on the start square.
+        Run(Sub()
+                NewBoard(1, 6, 1, "-9B")
+                Play(1)
+                Assert.Equal({0S, 1S}, {Locate(0), NowJunban})
+            End Sub)
     End Sub
 
     <Fact>
@@ -199,6 +205,16 @@ Public Class PlayerTests
                 Play(1)
                 GameOver()
                 Assert.Equal("ざんねん！次はがんばろう！", Form.Label1.Text)
+            End Sub)
+        ' A jump past square 100 ends the game at once, before the other piece can finish.
+        Run(Sub()
+                NewBoard(94, 99, 1, "09J")
+                Locate(0) = 100
+                Locate(1) = 93
+                NowJunban = 1
+                Play(2)
+                GameOver()
+                Assert.Equal({100S, "P1の勝ちです！おめでとう！"}, {Locate(0), Form.Label1.Text})
             End Sub)
     End Sub
 

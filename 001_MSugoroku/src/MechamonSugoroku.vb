@@ -135,8 +135,16 @@ Module MechamonSugoroku
                             'ここ休み。
                             Wait(15)
                             NowLocate(NowJunban) += j
+                            ' A jump back past the start stops on the start square.
+                            If NowLocate(NowJunban) < 0 Then
+                                NowLocate(NowJunban) = 0
+                            End If
                             ShowMap(NowJunban, NowLocate(NowJunban))
                             Wait(15)
+                            ' A jump past square 100 ends the game as a step past it does.
+                            If NowLocate(NowJunban) > 100 Then
+                                Gaming = False
+                            End If
 
                         Case 2                      '休むコマ
                             Form1.Label1.Text = KomaComment(NowLocate(NowJunban)) & vbCrLf & "一回やすみ。"
