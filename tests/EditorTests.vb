@@ -119,7 +119,7 @@ Public Class EditorTests
                 Assert.True(form.IsDisposed)
             End Sub)
         MSugoroku.MechamonSugoroku.LoadGame()
-        Assert.Equal({"T", "A"}, {Hidden(player, "GameMei"), Hidden(player, "GameAuther")})
+        Assert.Equal({"T", "A"}, {Hidden(player, "GameMei"), Hidden(player, "GameAuthor")})
         Assert.Equal({0S, 0S, 1S, 2S, 0S}, CType(Hidden(player, "KomaProperty"), Short()).Take(5))
         Assert.Equal({"", "+3X", "R", ""}, CType(Hidden(player, "KomaComment"), String()).Skip(1).Take(4))
     End Sub

@@ -10,7 +10,7 @@ Module MechamonSugoroku
     Public NowJunban As Short '今の手番
     Dim PlayerName(2) As String
     Dim GameMei As String
-    Dim GameAuther As String
+    Dim GameAuthor As String
     Public SaikoroMove As Boolean
     Public Jidou As Boolean
     Dim Gaming As Boolean
@@ -47,7 +47,7 @@ Module MechamonSugoroku
         '名前をとり終わってからFormをShowする。
         '名前が入力されるまえに格闘画面が出現してるとカッコ悪いし。
         Form1.Show()
-        Form1.Text = GameMei + " - by " & GameAuther
+        Form1.Text = GameMei + " - by " & GameAuthor
     End Sub
 
     Sub GameMain()
@@ -202,7 +202,7 @@ Module MechamonSugoroku
         ' The data file holds the title, then the author, then a property and a note for each of
         ' squares 1 to 100. Index 0 is the start square and is never loaded.
         Input(1, GameMei)
-        Input(1, GameAuther)
+        Input(1, GameAuthor)
         For i As Short = 1 To 100
             Input(1, KomaProperty(i))
             Input(1, KomaComment(i))
