@@ -223,36 +223,36 @@ Module MechamonSugoroku
 
 
     ''' <summary>
-    ''' This draws 7 squares, starting at K2, 1000 twips apart. The piece of player K1 sits at the
-    ''' left. The other piece is placed at its offset, so an offset of 3 gives 3*1000+120 = 3120
-    ''' twips. Beyond 6 squares it is put at -500.
+    ''' This draws 7 squares, starting at square Locate, 1000 twips apart. The piece of player
+    ''' Junban sits at the left. The other piece is placed at its offset, so an offset of 3 gives
+    ''' 3*1000+120 = 3120 twips. Beyond 6 squares it is put at -500.
     ''' </summary>
-    Sub ShowMap(ByRef K1 As Short, ByRef K2 As Short)
+    Sub ShowMap(ByRef Junban As Short, ByRef Locate As Short)
         Dim i, x, y As Short
         Dim positionX As Short
         For i = 0 To 6
             Form1.imgKoma(i).Visible = False
             positionX = CShort(i * 1000 + 100)
-            Select Case K2 + CShort(i)
+            Select Case Locate + i
                 Case 0
-                    Form1.imgKoma(i).Image = Form1.Sozai(CShort(0)).Image
+                    Form1.imgKoma(i).Image = Form1.Sozai(0).Image
                     y = 960
                 Case 101
-                    Form1.imgKoma(i).Image = Form1.Sozai(CShort(4)).Image
+                    Form1.imgKoma(i).Image = Form1.Sozai(4).Image
                     y = 960
                 Case Is > 101
                     ' Squares past the goal are moved to 10000 twips, outside the view.
                     positionX = 10000
                 Case Else
-                    Select Case KomaProperty(K2 + CShort(i))
+                    Select Case KomaProperty(Locate + i)
                         Case 0
-                            Form1.imgKoma(i).Image = Form1.Sozai(CShort(1)).Image
+                            Form1.imgKoma(i).Image = Form1.Sozai(1).Image
                             y = 1150
                         Case 1
-                            Form1.imgKoma(i).Image = Form1.Sozai(CShort(2)).Image
+                            Form1.imgKoma(i).Image = Form1.Sozai(2).Image
                             y = 1000
                         Case 2
-                            Form1.imgKoma(i).Image = Form1.Sozai(CShort(3)).Image
+                            Form1.imgKoma(i).Image = Form1.Sozai(3).Image
                             y = 1080
                     End Select
             End Select
@@ -261,7 +261,7 @@ Module MechamonSugoroku
             Form1.imgKoma(i).Left = CInt(VB6.TwipsToPixelsX(positionX))
             Form1.imgKoma(i).Visible = True
         Next
-        Select Case K1
+        Select Case Junban
             Case 0
                 x = NowLocate(1) - NowLocate(0)
                 Form1.koma(0).Left = CInt(VB6.TwipsToPixelsX(120))
