@@ -14,12 +14,9 @@ Partial Friend Class Form1
         Call ShowMap(0, 0)
     End Sub
     Private Sub Form1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         ' End quits the whole program at once on any close except Windows shutdown.
-        If UnloadMode <> System.Windows.Forms.CloseReason.WindowsShutDown Then
+        If eventArgs.CloseReason <> System.Windows.Forms.CloseReason.WindowsShutDown Then
             End
         End If
-        eventArgs.Cancel = Cancel
     End Sub
 End Class
